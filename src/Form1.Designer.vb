@@ -1,0 +1,82 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ColorCodesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearChartCacheToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BugsSuggestionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MenuStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OptionsToolStripMenuItem, Me.ColorCodesToolStripMenuItem, Me.ClearChartCacheToolStripMenuItem, Me.BugsSuggestionsToolStripMenuItem})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(484, 24)
+        Me.MenuStrip1.TabIndex = 0
+        '
+        'OptionsToolStripMenuItem
+        '
+        Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
+        Me.OptionsToolStripMenuItem.Text = "Options"
+        '
+        'ColorCodesToolStripMenuItem
+        '
+        Me.ColorCodesToolStripMenuItem.Name = "ColorCodesToolStripMenuItem"
+        Me.ColorCodesToolStripMenuItem.Text = "Color Codes"
+        '
+        'ClearChartCacheToolStripMenuItem
+        '
+        Me.ClearChartCacheToolStripMenuItem.Name = "ClearChartCacheToolStripMenuItem"
+        Me.ClearChartCacheToolStripMenuItem.Text = "Clear Chart Cache"
+        '
+        'BugsSuggestionsToolStripMenuItem
+        '
+        Me.BugsSuggestionsToolStripMenuItem.Name = "BugsSuggestionsToolStripMenuItem"
+        Me.BugsSuggestionsToolStripMenuItem.Text = "Bugs/Suggestions"
+        '
+        'Form1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(484, 261)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.Name = "Form1"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Doom Writer"
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColorCodesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClearChartCacheToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BugsSuggestionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class
