@@ -30,10 +30,12 @@ Partial Class Options
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})
         Me.DataGridView1.Location = New System.Drawing.Point(12, 12)
         Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.RowCount = 1
         Me.DataGridView1.Size = New System.Drawing.Size(360, 200)
         Me.DataGridView1.TabIndex = 0
         '
