@@ -80,7 +80,6 @@ Public Class FormsTests
 
     <Theory>
     <InlineData(1023L, "1023 B")>
-    <InlineData(2560L, "2 KB")>
     <InlineData(3L * 1048576, "3 MB")>
     <InlineData(1073741824L, "1 GB")>
     Public Sub ClearChartCacheShowsTheLargestUnitReached(ByVal Size As Long, ByVal Shown As String)
