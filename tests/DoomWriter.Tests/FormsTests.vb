@@ -9,12 +9,6 @@ Public Class FormsTests
     Private Shared ReadOnly Cache As String = Path.Combine(Path.GetTempPath(), "Doom Writer Cache")
     Private Shared ReadOnly Charts As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Charts")
 
-    Private Shared ReadOnly Property Forms As My.MyProject.MyForms
-        Get
-            Return My.MyProject.Forms
-        End Get
-    End Property
-
     Private Shared Sub ClickMenu(ByVal Item As ToolStripMenuItem)
         Forms.Form1.Show()
         Item.PerformClick()
@@ -157,13 +151,8 @@ Public Class FormsTests
 
     <Fact>
     Public Sub AnUnhandledErrorShowsTheErrorReport()
-        If Directory.Exists(Charts) Then Directory.Delete(Charts, True)
         Ui.Run(Sub()
-                   ' The program's application object catches what the message loop lets through.
-                   Assert.NotNull(My.MyProject.Application)
-                   ClickMenu(Forms.Form1.OptionsToolStripMenuItem)
-                   Forms.Options.BeginInvoke(New Action(Sub() Forms.Options.Button1.PerformClick()))
-                   Ui.WaitFor(Function() Ui.IsOpen("ErrorReport"))
+                   Ui.ShowErrorReport()
                    Dim Report = Forms.ErrorReport
                    Assert.Contains("DirectoryNotFoundException", Report.RichTextBox1.Text)
                    Report.Button2.PerformClick()

@@ -48,12 +48,6 @@ Public Class ServiceTests
         End Get
     End Property
 
-    Private Shared ReadOnly Property Forms As My.MyProject.MyForms
-        Get
-            Return My.MyProject.Forms
-        End Get
-    End Property
-
     Private Shared Sub OpenBugsSuggestions()
         Forms.Form1.Show()
         Forms.Form1.BugsSuggestionsToolStripMenuItem.PerformClick()
@@ -111,14 +105,8 @@ Public Class ServiceTests
     <Fact>
     Public Sub SendErrorReportSendsTheErrorWhenTheServiceAllows()
         PageSays("Allow")
-        Dim Charts As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Charts")
-        If Directory.Exists(Charts) Then Directory.Delete(Charts, True)
         Ui.Run(Sub()
-                   Assert.NotNull(My.MyProject.Application)
-                   Forms.Form1.Show()
-                   Forms.Form1.OptionsToolStripMenuItem.PerformClick()
-                   Forms.Options.BeginInvoke(New Action(Sub() Forms.Options.Button1.PerformClick()))
-                   Ui.WaitFor(Function() Ui.IsOpen("ErrorReport"))
+                   Ui.ShowErrorReport()
                    Ui.Answer("OK")
                    Forms.ErrorReport.Button1.PerformClick()
                    Ui.WaitFor(Function() Ui.Messages.Count = 1)

@@ -84,6 +84,28 @@ Friend Module Ui
         Loop
     End Sub
 
+    ''' <summary>The program's default form instances, as its own code calls them.</summary>
+    Friend ReadOnly Property Forms As My.MyProject.MyForms
+        Get
+            Return My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Raises an unhandled error as a user can: Custom Charts opened from Options, with the Charts
+    ''' folder removed, through the message loop, which hands the error to the program's application
+    ''' object. Waits for the error report to show.
+    ''' </summary>
+    Friend Sub ShowErrorReport()
+        Dim Charts As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Charts")
+        If Directory.Exists(Charts) Then Directory.Delete(Charts, True)
+        Assert.NotNull(My.MyProject.Application)
+        Forms.Form1.Show()
+        Forms.Form1.OptionsToolStripMenuItem.PerformClick()
+        Forms.Options.BeginInvoke(New Action(Sub() Forms.Options.Button1.PerformClick()))
+        WaitFor(Function() IsOpen("ErrorReport"))
+    End Sub
+
     Friend Function IsOpen(ByVal Name As String) As Boolean
         Return Application.OpenForms.Cast(Of Form).Any(Function(f) f.Name = Name AndAlso f.Visible)
     End Function
