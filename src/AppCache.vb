@@ -7,7 +7,7 @@ Public Class AppCache
     ''' <summary>
     ''' Holds the byte total while summing, then is overwritten by the value in the chosen unit.
     ''' </summary>
-    Private TotalCacheSize As Integer = 0
+    Private TotalCacheSize As Long = 0
     Private FinalString As String = ""
 
     Private Sub AppCache_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
@@ -38,7 +38,7 @@ Public Class AppCache
 
                 For Each FileChart As String In My.Computer.FileSystem.GetFiles(AppDir)
                     'Get the file size
-                    Dim FileSize As Integer = My.Computer.FileSystem.GetFileInfo(FileChart).Length
+                    Dim FileSize As Long = My.Computer.FileSystem.GetFileInfo(FileChart).Length
                     'Add the file size to the TotalSize variable
                     TotalCacheSize = TotalCacheSize + FileSize
                 Next

@@ -115,10 +115,12 @@ Public Class CheckStatus
     End Sub
 
     ''' <summary>
-    ''' The timer is not stopped here, so this message repeats every 25 seconds while the form stays
-    ''' open.
+    ''' Shows the timeout once, then ends the check by closing the form.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        'Stop the timer
+        Timer1.Enabled = False
         MessageBox.Show("Connection timeout", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Me.Close()
     End Sub
 End Class

@@ -79,12 +79,9 @@ Public Class CustomCharts
         If Path.GetExtension(OpenFileDialog1.FileName).ToLower = ".dwriter" Then
 
             Dim ChartFile As String = System.IO.Path.Combine(System.AppDomain.CurrentDomain.BaseDirectory, "Charts\" & Path.GetFileName(OpenFileDialog1.FileName))
-            ' An existing chart with the same name is replaced by the import.
-            If My.Computer.FileSystem.FileExists(ChartFile) Then
-                My.Computer.FileSystem.DeleteFile(ChartFile)
-            End If
+            ' The chart is copied beside the old one first; CopyCompleted replaces the old one once the copy has succeeded.
             Dim CopyFileB As New System.Net.WebClient
-            CopyFileB.DownloadFileAsync(New Uri(OpenFileDialog1.FileName), ChartFile)
+            CopyFileB.DownloadFileAsync(New Uri(OpenFileDialog1.FileName), ChartFile & ".part", ChartFile)
             AddHandler CopyFileB.DownloadFileCompleted, AddressOf CopyCompleted
             AddHandler CopyFileB.DownloadProgressChanged, AddressOf CopyProgressChanged
             ImportingChart.Show()
@@ -98,9 +95,20 @@ Public Class CustomCharts
         ImportingChart.Label1.Text = "Importing chart... " & e.ProgressPercentage & "%"
     End Sub
 
-    Private Sub CopyCompleted()
+    Private Sub CopyCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+        CType(sender, System.Net.WebClient).Dispose()
         ImportingChart.Close()
         Me.Enabled = True
+        Dim ChartFile As String = e.UserState
+        If e.Error Is Nothing Then
+            ' An existing chart with the same name is replaced by the import.
+            If My.Computer.FileSystem.FileExists(ChartFile) Then
+                My.Computer.FileSystem.DeleteFile(ChartFile)
+            End If
+            My.Computer.FileSystem.MoveFile(ChartFile & ".part", ChartFile)
+        Else
+            MessageBox.Show("An error occured while trying to import the selected chart.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         ' Reloading makes the imported chart appear and adds it to the size total.
         RefreshList()
     End Sub

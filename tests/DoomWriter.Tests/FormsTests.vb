@@ -75,7 +75,7 @@ Public Class FormsTests
     <Theory>
     <InlineData(1023L, "1023 B")>
     <InlineData(3L * 1048576, "3 MB")>
-    <InlineData(1073741824L, "1 GB")>
+    <InlineData(3L * 1073741824, "3 GB")>
     Public Sub ClearChartCacheShowsTheLargestUnitReached(ByVal Size As Long, ByVal Shown As String)
         MakeFiles(Cache, F("Chart/a.png", Size))
         Ui.Run(Sub()
@@ -113,6 +113,11 @@ Public Class FormsTests
                    Assert.False(Ui.IsOpen("ImportingChart"))
                    Assert.Equal({"a.DWRITER", "b.dwriter", "c.dwriter"}, Dialog.ListBox1.Items.Cast(Of String))
                    Assert.Equal(100, New FileInfo(Path.Combine(Charts, "c.dwriter")).Length)
+                   ' A chart that already sits in Charts stays there.
+                   Ui.Choose(Dialog.OpenFileDialog1, Path.Combine(Charts, "b.dwriter"))
+                   Dialog.Button2.PerformClick()
+                   Ui.WaitFor(Function() Dialog.Enabled)
+                   Assert.Equal(400, New FileInfo(Path.Combine(Charts, "b.dwriter")).Length)
 
                    ' Delete asks first.
                    Dialog.ListBox1.SelectedIndex = 0

@@ -83,7 +83,7 @@ Public Class ServiceTests
     End Sub
 
     <Fact>
-    Public Sub WithNeitherWordCheckStatusStaysAndTimesOutEvery25Seconds()
+    Public Sub WithNeitherWordCheckStatusTimesOutOnceAfter25SecondsAndCloses()
         PageSays("maintenance")
         Ui.Run(Sub()
                    OpenBugsSuggestions()
@@ -92,13 +92,11 @@ Public Class ServiceTests
                    Application.DoEvents()
                    Assert.True(Ui.IsOpen("CheckStatus"))
                    Assert.Equal(25000, Check.Timer1.Interval)
-                   ' The same timer, run faster: the message repeats while the form stays open.
+                   ' The same timer, run faster: one message, then the check ends.
                    Check.Timer1.Interval = 100
                    Ui.Answer("OK")
-                   Ui.Answer("OK")
-                   Ui.WaitFor(Function() Ui.Messages.Count = 2)
-                   Assert.All(Ui.Messages, Sub(m) Assert.Equal("Connection timeout", m))
-                   Assert.True(Ui.IsOpen("CheckStatus"))
+                   Ui.WaitFor(Function() Not Ui.IsOpen("CheckStatus"))
+                   Assert.Equal("Connection timeout", Ui.Messages.Single())
                End Sub)
     End Sub
 
