@@ -36,8 +36,9 @@ Public Class Form1
     ''' </summary>
     Public Function SendErrorReport(ByVal Report As String) As Boolean
         Try
-            Dim Sender As New System.Net.WebClient
-            Sender.UploadString("http://www.status-site.example/DWBugReport.html", Report)
+            Using Sender As New System.Net.WebClient
+                Sender.UploadString("http://www.status-site.example/DWBugReport.html", Report)
+            End Using
             MessageBox.Show("Your report has been sent. Thank you!", "Doom Writer", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return True
         Catch ex As System.Net.WebException
