@@ -39,8 +39,7 @@ Public Class CustomCharts
         ' Sorting before filling the list box keeps both lists in one order.
         CheckList.Sort()
         For i = 0 To CheckList.Count - 1
-            Dim str As String = CheckList.Item(i)
-            ListBox1.Items.Add(str) 'add to form
+            ListBox1.Items.Add(CheckList.Item(i)) 'add to form
         Next
 
         ' Each unit is used below 1024 of it, rounded to two places; 1536 bytes shows as 1.5 KB.
