@@ -116,7 +116,7 @@ Public Class FormsTests
                    ' A chart that already sits in Charts stays there.
                    Ui.Choose(Dialog.OpenFileDialog1, Path.Combine(Charts, "b.dwriter"))
                    Dialog.Button2.PerformClick()
-                   Ui.WaitFor(Function() Dialog.Enabled)
+                   Ui.WaitFor(Function() Not Ui.IsOpen("ImportingChart"))
                    Assert.Equal(400, New FileInfo(Path.Combine(Charts, "b.dwriter")).Length)
 
                    ' Delete asks first.
