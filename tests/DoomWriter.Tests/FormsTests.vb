@@ -9,11 +9,6 @@ Public Class FormsTests
     Private Shared ReadOnly Cache As String = Path.Combine(Path.GetTempPath(), "Doom Writer Cache")
     Private Shared ReadOnly Charts As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Charts")
 
-    Private Shared Sub ClickMenu(ByVal Item As ToolStripMenuItem)
-        Forms.Form1.Show()
-        Item.PerformClick()
-    End Sub
-
     ''' <summary>Makes the folder anew with files of the given names and sizes; sizes are sparse.</summary>
     Private Shared Sub MakeFiles(ByVal Folder As String, ParamArray Files() As Tuple(Of String, Long))
         If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
@@ -33,7 +28,7 @@ Public Class FormsTests
     <Fact>
     Public Sub ColorCodesShowsTheListAndOkCloses()
         Ui.Run(Sub()
-                   ClickMenu(Forms.Form1.ColorCodesToolStripMenuItem)
+                   Ui.ClickMenu(Forms.Form1.ColorCodesToolStripMenuItem)
                    Assert.True(Ui.IsOpen("Colors"))
                    Assert.Contains("A - Brick", Forms.Colors.Label1.Text)
                    Assert.Contains("V - Cyan", Forms.Colors.Label1.Text)
@@ -47,7 +42,7 @@ Public Class FormsTests
         ' The file lying directly in the cache folder is not counted.
         MakeFiles(Cache, F("Chart1/a.png", 1000), F("Chart2/b.png", 1560), F("loose.png", 5000))
         Ui.Run(Sub()
-                   ClickMenu(Forms.Form1.ClearChartCacheToolStripMenuItem)
+                   Ui.ClickMenu(Forms.Form1.ClearChartCacheToolStripMenuItem)
                    Assert.Equal("Current application chart cache:" & Environment.NewLine & "2 KB", Forms.AppCache.Label1.Text)
                    Ui.Answer("No")
                    Forms.AppCache.Button1.PerformClick()
@@ -66,7 +61,7 @@ Public Class FormsTests
     Public Sub ClearChartCacheWithNoCacheFolderShowsZeroAndDisablesTheButton()
         If Directory.Exists(Cache) Then Directory.Delete(Cache, True)
         Ui.Run(Sub()
-                   ClickMenu(Forms.Form1.ClearChartCacheToolStripMenuItem)
+                   Ui.ClickMenu(Forms.Form1.ClearChartCacheToolStripMenuItem)
                    Assert.EndsWith(Environment.NewLine & "0 B", Forms.AppCache.Label1.Text)
                    Assert.False(Forms.AppCache.Button1.Enabled)
                End Sub)
@@ -85,7 +80,7 @@ Public Class FormsTests
     End Sub
 
     Private Shared Sub OpenCustomCharts()
-        ClickMenu(Forms.Form1.OptionsToolStripMenuItem)
+        Ui.ClickMenu(Forms.Form1.OptionsToolStripMenuItem)
         Forms.Options.Button1.PerformClick()
         Assert.True(Ui.IsOpen("CustomCharts"))
     End Sub

@@ -49,8 +49,7 @@ Public Class ServiceTests
     End Property
 
     Private Shared Sub OpenBugsSuggestions()
-        Forms.Form1.Show()
-        Forms.Form1.BugsSuggestionsToolStripMenuItem.PerformClick()
+        Ui.ClickMenu(Forms.Form1.BugsSuggestionsToolStripMenuItem)
     End Sub
 
     <Fact>

@@ -100,10 +100,15 @@ Friend Module Ui
         Dim Charts As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Charts")
         If Directory.Exists(Charts) Then Directory.Delete(Charts, True)
         Assert.NotNull(My.MyProject.Application)
-        Forms.Form1.Show()
-        Forms.Form1.OptionsToolStripMenuItem.PerformClick()
+        ClickMenu(Forms.Form1.OptionsToolStripMenuItem)
         Forms.Options.BeginInvoke(New Action(Sub() Forms.Options.Button1.PerformClick()))
         WaitFor(Function() IsOpen("ErrorReport"))
+    End Sub
+
+    ''' <summary>Clicks an item of the main window's menu, with the main window shown.</summary>
+    Friend Sub ClickMenu(ByVal Item As ToolStripMenuItem)
+        Forms.Form1.Show()
+        Item.PerformClick()
     End Sub
 
     Friend Function IsOpen(ByVal Name As String) As Boolean
